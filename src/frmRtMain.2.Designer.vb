@@ -1,0 +1,65 @@
+Partial Class frmRtMain
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _lblCRtAdd_3 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtI_2 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtI_3 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtI_1 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtI_0 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtAdd_1 As System.Windows.Forms.Label
+	Public WithEvents _lblCRtAdd_0 As System.Windows.Forms.Label
+	Public WithEvents Label7 As System.Windows.Forms.Label
+	Public WithEvents _Label5_11 As System.Windows.Forms.Label
+	Public WithEvents _Label5_17 As System.Windows.Forms.Label
+	Public WithEvents _Label5_16 As System.Windows.Forms.Label
+	Public WithEvents _Label5_15 As System.Windows.Forms.Label
+	Public WithEvents _Label5_14 As System.Windows.Forms.Label
+	Public WithEvents _Label5_13 As System.Windows.Forms.Label
+	Public WithEvents _Label5_12 As System.Windows.Forms.Label
+	Public WithEvents _Label5_10 As System.Windows.Forms.Label
+	Public WithEvents _Label5_9 As System.Windows.Forms.Label
+	Public WithEvents _Label5_8 As System.Windows.Forms.Label
+	Public WithEvents _Label6_6 As System.Windows.Forms.Label
+	Public WithEvents _Label5_7 As System.Windows.Forms.Label
+	Public WithEvents _Label6_5 As System.Windows.Forms.Label
+	Public WithEvents _Label5_6 As System.Windows.Forms.Label
+	Public WithEvents _Label6_4 As System.Windows.Forms.Label
+	Public WithEvents _Label5_5 As System.Windows.Forms.Label
+	Public WithEvents _Label5_4 As System.Windows.Forms.Label
+	Public WithEvents _Label6_3 As System.Windows.Forms.Label
+	Public WithEvents _Label5_3 As System.Windows.Forms.Label
+	Public WithEvents _Label6_2 As System.Windows.Forms.Label
+	Public WithEvents _Label5_2 As System.Windows.Forms.Label
+	Public WithEvents _Label6_1 As System.Windows.Forms.Label
+	Public WithEvents _Label5_1 As System.Windows.Forms.Label
+	Public WithEvents _Label6_0 As System.Windows.Forms.Label
+	Public WithEvents _Label5_0 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents Label2 As System.Windows.Forms.Label
+	Public WithEvents Label1 As System.Windows.Forms.Label
+	Public WithEvents Label5 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents Label6 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents Option1 As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents lblCRtAdd As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents lblCRtI As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+	Public WithEvents txt2Var As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txt3Var As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txt4Var As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtCpxI As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtCpxR As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtCubeCo As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtCubeI As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtCubeR As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtInterpX As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtInterpY As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQrtCo As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQrtI As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQrtR As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQuadCo As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQuadI As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txtQuadR As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents txt4ISol As System.Windows.Forms.TextBox
+#End Region
+End Class
