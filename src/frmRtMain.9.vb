@@ -57,7 +57,7 @@ Partial Friend Class frmRtMain
                 lblCRtI(6).Visible = True
                 txtQrtR(3).Text = DisNum(Z)
                 txtQrtI(3).Visible = True
-                txtQrtI(3).Text = DisNum(X4)
+                txtQrtI(3).Text = DisNum(-X4)
                 lblCRtAdd(7).Visible = True
                 lblCRtI(7).Visible = True
 			Else
