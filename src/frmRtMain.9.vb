@@ -196,22 +196,22 @@ Partial Friend Class frmRtMain
                     txtQrtI(J - 1).Text = DisNum(Checked1(J, 1))
                 End If
 			Next J
-			' The quartic is evaluated at the complex point in txt4Var only when both parts are
-			' filled.
-			If txt4Var(0).Text <> "" And txt4Var(1).Text <> "" Then
-                QrtEq(CSng(txt4Var(0).Text), CSng(txt4Var(1).Text), RealPart, Imaginary)
-				txt4RSol.Text = DisNum(RealPart)
-				If Imaginary = 0 Then
-                    Label5(61).Visible = False
-                    Label5(64).Visible = False
-                    txt4ISol.Visible = False
-                Else
-                    Label5(61).Visible = True
-                    Label5(64).Visible = True
-                    txt4ISol.Visible = True
-                    txt4ISol.Text = DisNum(Imaginary)
-                End If
-			End If
+		End If
+		' The quartic is evaluated at the complex point in txt4Var only when both parts are
+		' filled.
+		If txt4Var(0).Text <> "" And txt4Var(1).Text <> "" Then
+            QrtEq(CSng(txt4Var(0).Text), CSng(txt4Var(1).Text), RealPart, Imaginary)
+			txt4RSol.Text = DisNum(RealPart)
+			If Imaginary = 0 Then
+                Label5(61).Visible = False
+                Label5(64).Visible = False
+                txt4ISol.Visible = False
+            Else
+                Label5(61).Visible = True
+                Label5(64).Visible = True
+                txt4ISol.Visible = True
+                txt4ISol.Text = DisNum(Imaginary)
+            End If
 		End If
 	End Sub
 	''' <summary>

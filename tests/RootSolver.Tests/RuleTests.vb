@@ -59,9 +59,11 @@ Public Class RuleTests
 	Public Sub QuarticWithAZeroConstantTerm()
 		Using Form = ShowForm(Upgraded:=True)
 			Type(Form.txtQrtCo, "1", "2", "3", "0")
+			Type(Form.txt4Var, "1", "1")
 			Click(Form.cmdQuartic)
 			Assert.Equal({"0", "-1.2757", "0.137841", "0.137841"}, Texts(Form.txtQrtR, 0, 1, 2, 3))
 			Assert.Equal({"1.5273", "-1.5273"}, Texts(Form.txtQrtI, 2, 3))
+			Assert.Equal({"-3.0000", "9.0000"}, {Form.txt4RSol.Text, Form.txt4ISol.Text})
 			Assert.True(Form.lblCRtAdd(7).Visible)
 			Assert.Equal("+", Form.lblCRtAdd(7).Text)
 
