@@ -346,6 +346,7 @@ Partial Friend Class frmRtMain
             txtCpxI(5).Text = DisNum(RatioI)
         End If
         'exponents
+        If txtCpxE.Text = "" Then Exit Sub
         txtCpxE.Text = CStr(Int(CDbl(txtCpxE.Text)))
 
         ' Int has already rounded the exponent down, so 2.7 becomes 2 and -0.5 becomes -1, which
@@ -367,6 +368,7 @@ Partial Friend Class frmRtMain
                 Exit Sub
             End If
         End If
+        If txtCpxR(6).Text = "" Or txtCpxI(6).Text = "" Then Exit Sub
         CpxExp(CSng(txtCpxR(6).Text), CSng(txtCpxI(6).Text), CShort(txtCpxE.Text), Y, X)
         txtCpxR(7).Text = DisNum(Y)
         txtCpxI(7).Text = DisNum(X)
@@ -374,7 +376,7 @@ Partial Friend Class frmRtMain
 
     Private Sub cmdIntExt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIntExt.Click
 		Dim SlopeIO As Double
-        If txtInterpX(1).Text = "" Or txtInterpX(2).Text = "" Or txtInterpY(1).Text = "" Or txtInterpY(2).Text = "" Then
+        If txtInterpX(1).Text = "" Or txtInterpX(2).Text = "" Or txtInterpY(1).Text = "" Or txtInterpY(2).Text = "" Or txtInterpX(0).Text = "" Then
             MsgBox("Unrecognized Interpolation Point(s)", MsgBoxStyle.OkOnly, "Input ERROR")
             Exit Sub
         End If
@@ -425,7 +427,8 @@ Partial Friend Class frmRtMain
     '' Format Function Into Better Readable Variable Format
     Private Function DisNum(ByRef Value As Double) As String
         Dim ReVal As Integer
-        ReVal = CInt(System.Math.Abs(Value))
+        ReVal = Integer.MaxValue
+        If System.Math.Abs(Value) < ReVal Then ReVal = CInt(System.Math.Abs(Value))
         ' Select Case takes the first matching range, so decimals grow as magnitude shrinks:
         ' 1234.5 shows as 1234.50, 3.14159 as 3.1416 and 0.3 as 0.300000. Magnitudes above
         ' 1,000,000 fall to the scientific format.

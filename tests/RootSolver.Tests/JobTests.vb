@@ -90,6 +90,20 @@ Public Class JobTests
 			Form.txtCpxE.Text = "1"
 			Click(Form.cmdCpx)
 			Assert.Equal({"1.000", "1.000"}, {Form.txtCpxR(7).Text, Form.txtCpxI(7).Text})
+
+			' An empty exponent, or an exponent with no number to raise, leaves the power alone.
+			Form.txtCpxE.Text = ""
+			Click(Form.cmdCpx)
+			Form.txtCpxE.Text = "2"
+			Form.txtCpxR(6).Text = ""
+			Click(Form.cmdCpx)
+			Assert.Equal({"1.000", "1.000"}, {Form.txtCpxR(7).Text, Form.txtCpxI(7).Text})
+
+			' Dividing by 0 + 0i shows NaN rather than stopping the program.
+			Type(Form.txtCpxR, "", "", "", "1", "0")
+			Type(Form.txtCpxI, "", "", "", "2", "0")
+			Click(Form.cmdCpx)
+			Assert.Equal({"NaN", "NaN"}, {Form.txtCpxR(5).Text, Form.txtCpxI(5).Text})
 		End Using
 	End Sub
 

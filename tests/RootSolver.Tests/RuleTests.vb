@@ -21,6 +21,8 @@ Public Class RuleTests
 			Type(Form.txtInterpY, "", "1", "5")
 			Assert.Equal({"Unrecognized Interpolation Point(s)"}, Click(Form.cmdIntExt))
 			Assert.Equal("", Form.txtInterpY(0).Text)
+			Type(Form.txtInterpX, "", "0", "2")
+			Assert.Equal({"Unrecognized Interpolation Point(s)"}, Click(Form.cmdIntExt))
 		End Using
 	End Sub
 
@@ -79,7 +81,7 @@ Public Class RuleTests
 		Using Form = ShowForm()
 			Type(Form.txtCpxR, "", "", "1")
 			Type(Form.txtCpxI, "", "0", "0")
-			For Each Shown In {({"12345", "12345"}), ({"1234.5", "1234.50"}), ({"3.14159", "3.1416"}), ({"0.3", "0.300000"}), ({"2000000", "2.00E+06"})}
+			For Each Shown In {({"12345", "12345"}), ({"1234.5", "1234.50"}), ({"3.14159", "3.1416"}), ({"0.3", "0.300000"}), ({"2000000", "2.00E+06"}), ({"1E+10", "1.00E+10"})}
 				Form.txtCpxR(1).Text = Shown(0)
 				Click(Form.cmdCpx)
 				Assert.Equal(Shown(1), Form.txtCpxR(0).Text)
