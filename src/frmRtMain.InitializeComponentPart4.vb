@@ -1,9 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports system.math
-Imports Microsoft.VisualBasic.Compatibility
-
 Partial Friend Class frmRtMain
 	Inherits System.Windows.Forms.Form
 	

@@ -2,9 +2,6 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmRtMain
 	Inherits System.Windows.Forms.Form
 #Region "Upgrade Support "
-#End Region 
-	'DECLARATIONS
-#Region "Windows Form Designer generated code "
 	Public Shared Property DefInstance() As frmRtMain
 		Get
 			' A disposed instance is replaced rather than returned, so a closed form comes back

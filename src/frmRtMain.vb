@@ -1,10 +1,3 @@
-#Region "Imports"
-
-Imports System.Drawing.Printing
-Imports System.ComponentModel
-
-#End Region
-
 Partial Friend Class frmRtMain
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
