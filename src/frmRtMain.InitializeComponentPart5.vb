@@ -3,51 +3,51 @@ Partial Friend Class frmRtMain
 #Region "Designer"
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmRtMain))
-        _Label5_13.RightToLeft = 0
+        _Label5_13.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_13.Size = New System.Drawing.Size(9, 17)
         _Label5_13.TabIndex = 88
         _Label5_13.Text = "+"
         _Label5_12.BackColor = System.Drawing.Color.Transparent
         _Label5_12.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_12.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_12.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_12.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_12, CType(12, Short))
         _Label5_12.Location = New System.Drawing.Point(136, 128)
         _Label5_12.Name = "_Label5_12"
-        _Label5_12.RightToLeft = 0
+        _Label5_12.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_12.Size = New System.Drawing.Size(9, 17)
         _Label5_12.TabIndex = 87
         _Label5_12.Text = "+"
         _Label5_10.BackColor = System.Drawing.Color.Transparent
         _Label5_10.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_10.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_10.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_10.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_10, CType(10, Short))
         _Label5_10.Location = New System.Drawing.Point(224, 232)
         _Label5_10.Name = "_Label5_10"
-        _Label5_10.RightToLeft = 0
+        _Label5_10.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_10.Size = New System.Drawing.Size(17, 17)
         _Label5_10.TabIndex = 86
         _Label5_10.Text = "X"
         _Label5_9.BackColor = System.Drawing.Color.Transparent
         _Label5_9.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_9.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_9.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_9.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_9, CType(9, Short))
         _Label5_9.Location = New System.Drawing.Point(200, 128)
         _Label5_9.Name = "_Label5_9"
-        _Label5_9.RightToLeft = 0
+        _Label5_9.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_9.Size = New System.Drawing.Size(17, 17)
         _Label5_9.TabIndex = 85
         _Label5_9.Text = "X"
         _Label5_8.BackColor = System.Drawing.Color.Transparent
         _Label5_8.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_8.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_8.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_8.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_8, CType(8, Short))
         _Label5_8.Location = New System.Drawing.Point(64, 232)
         _Label5_8.Name = "_Label5_8"
-        _Label5_8.RightToLeft = 0
+        _Label5_8.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_8.Size = New System.Drawing.Size(17, 17)
         _Label5_8.TabIndex = 84
         _Label5_8.Text = "X"
@@ -58,19 +58,19 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_6, CType(6, Short))
         _Label6_6.Location = New System.Drawing.Point(72, 224)
         _Label6_6.Name = "_Label6_6"
-        _Label6_6.RightToLeft = 0
+        _Label6_6.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_6.Size = New System.Drawing.Size(16, 17)
         _Label6_6.TabIndex = 83
         _Label6_6.Text = "3"
         _Label6_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
         _Label5_7.BackColor = System.Drawing.Color.Transparent
         _Label5_7.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_7.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_7.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_7.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_7, CType(7, Short))
         _Label5_7.Location = New System.Drawing.Point(144, 232)
         _Label5_7.Name = "_Label5_7"
-        _Label5_7.RightToLeft = 0
+        _Label5_7.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_7.Size = New System.Drawing.Size(17, 17)
         _Label5_7.TabIndex = 82
         _Label5_7.Text = "X"
@@ -81,18 +81,18 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_5, CType(5, Short))
         _Label6_5.Location = New System.Drawing.Point(156, 224)
         _Label6_5.Name = "_Label6_5"
-        _Label6_5.RightToLeft = 0
+        _Label6_5.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_5.Size = New System.Drawing.Size(9, 17)
         _Label6_5.TabIndex = 81
         _Label6_5.Text = "2"
         _Label5_6.BackColor = System.Drawing.Color.Transparent
         _Label5_6.Cursor = System.Windows.Forms.Cursors.Default
-        _Label5_6.Font = New System.Drawing.Font("Arial Black", 10.5!, 0, System.Drawing.GraphicsUnit.Point, 0)
+        _Label5_6.Font = New System.Drawing.Font("Arial Black", 10.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, 0)
         _Label5_6.ForeColor = System.Drawing.SystemColors.ControlText
         Label5.SetIndex(_Label5_6, CType(6, Short))
         _Label5_6.Location = New System.Drawing.Point(120, 128)
         _Label5_6.Name = "_Label5_6"
-        _Label5_6.RightToLeft = 0
+        _Label5_6.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_6.Size = New System.Drawing.Size(17, 17)
         _Label5_6.TabIndex = 80
         _Label5_6.Text = "X"
@@ -103,7 +103,7 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_4, CType(4, Short))
         _Label6_4.Location = New System.Drawing.Point(132, 120)
         _Label6_4.Name = "_Label6_4"
-        _Label6_4.RightToLeft = 0
+        _Label6_4.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_4.Size = New System.Drawing.Size(8, 24)
         _Label6_4.TabIndex = 79
         _Label6_4.Text = "2"
@@ -114,7 +114,7 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_5, CType(5, Short))
         _Label5_5.Location = New System.Drawing.Point(392, 16)
         _Label5_5.Name = "_Label5_5"
-        _Label5_5.RightToLeft = 0
+        _Label5_5.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_5.Size = New System.Drawing.Size(9, 17)
         _Label5_5.TabIndex = 76
         _Label5_5.Text = "Y"
@@ -125,7 +125,7 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_4, CType(4, Short))
         _Label5_4.Location = New System.Drawing.Point(392, 56)
         _Label5_4.Name = "_Label5_4"
-        _Label5_4.RightToLeft = 0
+        _Label5_4.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_4.Size = New System.Drawing.Size(9, 17)
         _Label5_4.TabIndex = 75
         _Label5_4.Text = "X"
@@ -136,7 +136,7 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_3, CType(3, Short))
         _Label6_3.Location = New System.Drawing.Point(496, 14)
         _Label6_3.Name = "_Label6_3"
-        _Label6_3.RightToLeft = 0
+        _Label6_3.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_3.Size = New System.Drawing.Size(9, 17)
         _Label6_3.TabIndex = 74
         _Label6_3.Text = "2"
@@ -147,7 +147,7 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_3, CType(3, Short))
         _Label5_3.Location = New System.Drawing.Point(488, 8)
         _Label5_3.Name = "_Label5_3"
-        _Label5_3.RightToLeft = 0
+        _Label5_3.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_3.Size = New System.Drawing.Size(9, 17)
         _Label5_3.TabIndex = 73
         _Label5_3.Text = "Y"
@@ -158,7 +158,7 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_2, CType(2, Short))
         _Label6_2.Location = New System.Drawing.Point(328, 30)
         _Label6_2.Name = "_Label6_2"
-        _Label6_2.RightToLeft = 0
+        _Label6_2.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_2.Size = New System.Drawing.Size(9, 17)
         _Label6_2.TabIndex = 72
         _Label6_2.Text = "1"
@@ -169,7 +169,7 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_2, CType(2, Short))
         _Label5_2.Location = New System.Drawing.Point(320, 24)
         _Label5_2.Name = "_Label5_2"
-        _Label5_2.RightToLeft = 0
+        _Label5_2.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_2.Size = New System.Drawing.Size(9, 17)
         _Label5_2.TabIndex = 71
         _Label5_2.Text = "Y"
@@ -180,7 +180,7 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_1, CType(1, Short))
         _Label6_1.Location = New System.Drawing.Point(496, 62)
         _Label6_1.Name = "_Label6_1"
-        _Label6_1.RightToLeft = 0
+        _Label6_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_1.Size = New System.Drawing.Size(9, 17)
         _Label6_1.TabIndex = 70
         _Label6_1.Text = "2"
@@ -191,7 +191,7 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_1, CType(1, Short))
         _Label5_1.Location = New System.Drawing.Point(488, 56)
         _Label5_1.Name = "_Label5_1"
-        _Label5_1.RightToLeft = 0
+        _Label5_1.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_1.Size = New System.Drawing.Size(9, 17)
         _Label5_1.TabIndex = 69
         _Label5_1.Text = "X"
@@ -202,7 +202,7 @@ Partial Friend Class frmRtMain
         Label6.SetIndex(_Label6_0, CType(0, Short))
         _Label6_0.Location = New System.Drawing.Point(328, 62)
         _Label6_0.Name = "_Label6_0"
-        _Label6_0.RightToLeft = 0
+        _Label6_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label6_0.Size = New System.Drawing.Size(9, 17)
         _Label6_0.TabIndex = 68
         _Label6_0.Text = "1"
@@ -213,47 +213,47 @@ Partial Friend Class frmRtMain
         Label5.SetIndex(_Label5_0, CType(0, Short))
         _Label5_0.Location = New System.Drawing.Point(320, 56)
         _Label5_0.Name = "_Label5_0"
-        _Label5_0.RightToLeft = 0
+        _Label5_0.RightToLeft = System.Windows.Forms.RightToLeft.No
         _Label5_0.Size = New System.Drawing.Size(9, 17)
         _Label5_0.TabIndex = 67
         _Label5_0.Text = "X"
         Label4.BackColor = System.Drawing.Color.Transparent
         Label4.Cursor = System.Windows.Forms.Cursors.Default
-        Label4.Font = New System.Drawing.Font("Arial", 10.5!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, 0)
+        Label4.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, 0)
         Label4.ForeColor = System.Drawing.SystemColors.ControlText
         Label4.Location = New System.Drawing.Point(48, 464)
         Label4.Name = "Label4"
-        Label4.RightToLeft = 0
+        Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Label4.Size = New System.Drawing.Size(209, 25)
         Label4.TabIndex = 66
         Label4.Text = "Complex Multiplication"
         Label3.BackColor = System.Drawing.Color.Transparent
         Label3.Cursor = System.Windows.Forms.Cursors.Default
-        Label3.Font = New System.Drawing.Font("Arial", 10.5!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, 0)
+        Label3.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, 0)
         Label3.ForeColor = System.Drawing.SystemColors.ControlText
         Label3.Location = New System.Drawing.Point(40, 200)
         Label3.Name = "Label3"
-        Label3.RightToLeft = 0
+        Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Label3.Size = New System.Drawing.Size(97, 25)
         Label3.TabIndex = 65
         Label3.Text = "Cubic Roots"
         Label2.BackColor = System.Drawing.Color.Transparent
         Label2.Cursor = System.Windows.Forms.Cursors.Default
-        Label2.Font = New System.Drawing.Font("Arial", 10.5!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, 0)
+        Label2.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, 0)
         Label2.ForeColor = System.Drawing.SystemColors.ControlText
         Label2.Location = New System.Drawing.Point(48, 104)
         Label2.Name = "Label2"
-        Label2.RightToLeft = 0
+        Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Label2.Size = New System.Drawing.Size(129, 25)
         Label2.TabIndex = 64
         Label2.Text = "Quadratic Roots"
         Label1.BackColor = System.Drawing.Color.Transparent
         Label1.Cursor = System.Windows.Forms.Cursors.Default
-        Label1.Font = New System.Drawing.Font("Arial", 10.5!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, 0)
+        Label1.Font = New System.Drawing.Font("Arial", 10.5!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, 0)
         Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Label1.Location = New System.Drawing.Point(8, 8)
         Label1.Name = "Label1"
-        Label1.RightToLeft = 0
+        Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Label1.Size = New System.Drawing.Size(209, 25)
         Label1.TabIndex = 0
         Label1.Text = "Interpolation / Extrapolation"
@@ -461,7 +461,7 @@ Partial Friend Class frmRtMain
         Me.Location = New System.Drawing.Point(2, 22)
         Me.MaximizeBox = False
         Me.Name = "frmRtMain"
-        Me.RightToLeft = 0
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Text = "Root Calculator"
         CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
