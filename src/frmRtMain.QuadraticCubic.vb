@@ -104,15 +104,14 @@ Partial Friend Class frmRtMain
 		Dim Real As Double
 		Dim Root As Double
 		Dim CmpxRt As Boolean
-		Dim MBRslt As MsgBoxResult
 		Dim Real2 As Double
 		Dim Root2 As Double
 		' Empty fields are caught here. Text that is not numeric still reaches CSng/CDbl and
 		' throws.
 		If txtQuadCo(0).Text = "" Or txtQuadCo(1).Text = "" Or txtQuadCo(2).Text = "" Then
-			MBRslt = MsgBox("Unrecognized Quadratic Coefficient(s)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
+			MsgBox("Unrecognized Quadratic Coefficient(s)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
 		ElseIf CSng(txtQuadCo(0).Text) = 0 Then 
-			MBRslt = MsgBox("Second Order Coefficient Error (0)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
+			MsgBox("Second Order Coefficient Error (0)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
 		Else
 			Call QuadSolve(CDbl(txtQuadCo(0).Text), CDbl(txtQuadCo(1).Text), CDbl(txtQuadCo(2).Text), CmpxRt, Real, Root)
 			If CmpxRt Then
@@ -184,11 +183,10 @@ Partial Friend Class frmRtMain
 		Dim Rt2 As Double
 		Dim Rt3 As Double
 		Dim CmpxRt As Boolean
-		Dim MBRslt As MsgBoxResult
 		Dim Real3 As Double
 		Dim Root3 As Double
 		If txtCubeCo(0).Text = "" Or txtCubeCo(1).Text = "" Or txtCubeCo(2).Text = "" Then
-			MBRslt = MsgBox("Unrecognized Cubic Coefficient(s)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
+			MsgBox("Unrecognized Cubic Coefficient(s)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
 		Else
 			A = CDbl(txtCubeCo(0).Text)
 			B = CDbl(txtCubeCo(1).Text)

@@ -251,7 +251,6 @@ Partial Friend Class frmRtMain
     End Sub
 
     Private Sub txt2Var_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txt2Var.TextChanged
-        Dim Index As Short = txt2Var.GetIndex(eventSender)
         ' Any edit clears the result, so no stale value stands beside changed inputs.
         txt2RSol.Text = ""
         txt2ISol.Text = ""
@@ -272,7 +271,6 @@ Partial Friend Class frmRtMain
     End Sub
 
     Private Sub txt3Var_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txt3Var.TextChanged
-        Dim Index As Short = txt3Var.GetIndex(eventSender)
         txt3RSol.Text = ""
         txt3ISol.Text = ""
     End Sub
@@ -289,7 +287,6 @@ Partial Friend Class frmRtMain
     End Sub
 
     Private Sub txt4Var_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txt4Var.TextChanged
-        Dim Index As Short = txt4Var.GetIndex(eventSender)
         txt4RSol.Text = ""
         txt4ISol.Text = ""
     End Sub
