@@ -104,8 +104,8 @@ Partial Friend Class frmRtMain
 		Dim Real As Double
 		Dim Root As Double
 		Dim CmpxRt As Boolean
-		Dim Real2 As Double
-		Dim Root2 As Double
+		Dim RealPart As Double
+		Dim Imaginary As Double
 		' Empty fields are caught here. Text that is not numeric still reaches CSng/CDbl and
 		' throws.
 		If txtQuadCo(0).Text = "" Or txtQuadCo(1).Text = "" Or txtQuadCo(2).Text = "" Then
@@ -138,9 +138,9 @@ Partial Friend Class frmRtMain
 			End If
 			'Quadratic Equation Solving
 			If Not (txt2Var(0).Text = "" Or txt2Var(1).Text = "") Then
-				QuadEq(CSng(txt2Var(0).Text), CSng(txt2Var(1).Text), Real2, Root2)
-				txt2RSol.Text = DisNum(Real2)
-				txt2ISol.Text = DisNum(Root2)
+				QuadEq(CSng(txt2Var(0).Text), CSng(txt2Var(1).Text), RealPart, Imaginary)
+				txt2RSol.Text = DisNum(RealPart)
+				txt2ISol.Text = DisNum(Imaginary)
 			End If
 		End If
 	End Sub
@@ -168,11 +168,11 @@ Partial Friend Class frmRtMain
 	''' z².
 	''' </summary>
 	Private Sub QuadEq(ByRef RVar As Double, ByRef IVar As Double, ByRef RealSol As Double, ByRef ImagSol As Double)
-		Dim SinTmp As Double
-		Dim CosTmp As Double
-		Call CpxExp(RVar, IVar, 2, CosTmp, SinTmp)
-		RealSol = CDbl(txtQuadCo(0).Text) * CosTmp + CSng(txtQuadCo(1).Text) * RVar + CSng(txtQuadCo(2).Text)
-		ImagSol = CDbl(txtQuadCo(0).Text) * SinTmp + CSng(txtQuadCo(1).Text) * IVar
+		Dim Im2 As Double
+		Dim Re2 As Double
+		Call CpxExp(RVar, IVar, 2, Re2, Im2)
+		RealSol = CDbl(txtQuadCo(0).Text) * Re2 + CSng(txtQuadCo(1).Text) * RVar + CSng(txtQuadCo(2).Text)
+		ImagSol = CDbl(txtQuadCo(0).Text) * Im2 + CSng(txtQuadCo(1).Text) * IVar
 	End Sub
 	Private Sub cmdCubic_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCubic.Click
 		Dim I As Short
@@ -183,8 +183,8 @@ Partial Friend Class frmRtMain
 		Dim Rt2 As Double
 		Dim Rt3 As Double
 		Dim CmpxRt As Boolean
-		Dim Real3 As Double
-		Dim Root3 As Double
+		Dim RealPart As Double
+		Dim Imaginary As Double
 		If txtCubeCo(0).Text = "" Or txtCubeCo(1).Text = "" Or txtCubeCo(2).Text = "" Then
 			MsgBox("Unrecognized Cubic Coefficient(s)", MsgBoxStyle.OKOnly, "Coefficient ERROR")
 		Else
@@ -241,9 +241,9 @@ Partial Friend Class frmRtMain
 			End If
 			'CUBIC EQUATION SOLVING
 			If Not (txt3Var(0).Text = "" Or txt3Var(1).Text = "") Then
-				Call CubEq(CSng(txt3Var(0).Text), CSng(txt3Var(1).Text), Real3, Root3)
-				txt3RSol.Text = DisNum(Real3)
-				txt3ISol.Text = DisNum(Root3)
+				Call CubEq(CSng(txt3Var(0).Text), CSng(txt3Var(1).Text), RealPart, Imaginary)
+				txt3RSol.Text = DisNum(RealPart)
+				txt3ISol.Text = DisNum(Imaginary)
 			End If
 		End If
 	End Sub
@@ -252,8 +252,8 @@ Partial Friend Class frmRtMain
 		Dim Q As Double
 		Dim S As Double
 		Dim T As Double
-		Dim Re As Double
-		Dim Im As Double
+		Dim U As Double
+		Dim V As Double
 		Dim Theta As Double
 		Dim Shft As Double
 		Dim M As Double
@@ -282,12 +282,12 @@ Partial Friend Class frmRtMain
 			' Math.Pow returns NaN for a negative base with a fractional exponent. The cube root
 			' is therefore taken of the absolute value and the sign is put back. Example: for x³ −
 			' 1, T = 1 and Theta = 0, which gives roots 1 and −0.5 ± 0.866i.
-			Re = IIf(T < 0, - 1, 1) * System.Math.Abs(T) ^ (1 / 3)
-			Im = IIf(Theta < 0, - 1, 1) * System.Math.Abs(Theta) ^ (1 / 3)
-			RealRt = Re + Im - A / 3
-			Root1 = (Re + Im) / -2 - A / 3
+			U = IIf(T < 0, - 1, 1) * System.Math.Abs(T) ^ (1 / 3)
+			V = IIf(Theta < 0, - 1, 1) * System.Math.Abs(Theta) ^ (1 / 3)
+			RealRt = U + V - A / 3
+			Root1 = (U + V) / -2 - A / 3
 			' This is the magnitude of the imaginary part, √3/2·(u − v).
-			Root2 = System.Math.Sqrt(3 / 4) * (Re - Im)
+			Root2 = System.Math.Sqrt(3 / 4) * (U - V)
 		Else
 			'CASES B AND C (3 REAL ROOTS)
 			SolType = False 

@@ -7,65 +7,65 @@ Partial Friend Class frmRtMain
     Private Sub cmdQuartic_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQuartic.Click
 		Dim A, H As Short
 		Dim B, C, D As Double
-		Dim Red As Boolean
-		Dim X1(1), X21(2), X22(1), QuadR, QuadI, Checked1(12, 1), Rt, RT1, RT2, Rr, II, Z, X, X4, Answer, Answer2, RealPart, Imaginary As Double
+		Dim Reduced As Boolean
+		Dim ConstCo(1), ResolventRts(2), LinearCo(1), QuadR, QuadI, CheckedRts(12, 1), CoefA, CoefB, CoefC, CoefD, Rt1, Rt2, Rt3, Answer, Answer2, RealPart, Imaginary As Double
 		Dim SolCount, N, K, StartK, I, J As Short
 		Dim TempX, TempY As Double
-		Dim ImagRts As Boolean
+		Dim ImagRts, CmpxRt As Boolean
 		If txtQrtCo(0).Text = "" Or txtQrtCo(1).Text = "" Or txtQrtCo(2).Text = "" Or txtQrtCo(3).Text = "" Then
             MsgBox("Unrecognized Quartic Coefficient(s)", MsgBoxStyle.OkOnly, "Coefficient ERROR")
 			Exit Sub
 		Else
-            RT1 = txtQrtCo(0).Text
-            RT2 = txtQrtCo(1).Text
-            Rr = txtQrtCo(2).Text
-            II = txtQrtCo(3).Text
+            CoefA = txtQrtCo(0).Text
+            CoefB = txtQrtCo(1).Text
+            CoefC = txtQrtCo(2).Text
+            CoefD = txtQrtCo(3).Text
 		End If
 		' A zero constant term makes x = 0 a root, so only the remaining cubic x^3 + a x^2 + b x +
 		' c is solved.
-		If II = 0 Then
-			Red = True
-			B = RT1
-			C = RT2
-			D = Rr
+		If CoefD = 0 Then
+			Reduced = True
+			B = CoefA
+			C = CoefB
+			D = CoefC
 		Else
-			Red = False
+			Reduced = False
 			' With a nonzero constant term this builds Ferrari's resolvent cubic y^3 - b y^2 + (ac
 			' - 4d) y + (4bd - a^2 d - c^2) for the monic quartic x^4 + a x^3 + b x^2 + c x + d,
 			' where a to d are the four coefficient boxes in order.
-			B = -1 * (RT2)
-			C = RT1 * Rr - 4 * II
-			D = 4 * RT2 * II - (RT1 ^ 2) * II - Rr ^ 2
+			B = -1 * (CoefB)
+			C = CoefA * CoefC - 4 * CoefD
+			D = 4 * CoefB * CoefD - (CoefA ^ 2) * CoefD - CoefC ^ 2
 		End If
-		CubicSolve(B, C, D, ImagRts, X, Z, X4)
-		If Red Then
+		CubicSolve(B, C, D, ImagRts, Rt1, Rt2, Rt3)
+		If Reduced Then
             txtQrtR(0).Text = "0"
             txtQrtI(0).Visible = False
             lblCRtAdd(4).Visible = False 'adding small 'i'
             lblCRtI(4).Visible = False 'small 'i'
-            txtQrtR(1).Text = DisNum(X)
+            txtQrtR(1).Text = DisNum(Rt1)
             txtQrtI(1).Visible = False
             lblCRtAdd(5).Visible = False
             lblCRtI(5).Visible = False
-			' When ImagRts is set, Z and X4 are shown as the real and imaginary parts. Otherwise
+			' When ImagRts is set, Rt2 and Rt3 are shown as the real and imaginary parts. Otherwise
 			' they are shown as two further real roots.
 			If ImagRts Then
-                txtQrtR(2).Text = DisNum(Z)
+                txtQrtR(2).Text = DisNum(Rt2)
                 txtQrtI(2).Visible = True
-                txtQrtI(2).Text = DisNum(X4)
+                txtQrtI(2).Text = DisNum(Rt3)
                 lblCRtAdd(6).Visible = True
                 lblCRtI(6).Visible = True
-                txtQrtR(3).Text = DisNum(Z)
+                txtQrtR(3).Text = DisNum(Rt2)
                 txtQrtI(3).Visible = True
-                txtQrtI(3).Text = DisNum(-X4)
+                txtQrtI(3).Text = DisNum(-Rt3)
                 lblCRtAdd(7).Visible = True
                 lblCRtI(7).Visible = True
 			Else
-                txtQrtR(2).Text = DisNum(Z)
+                txtQrtR(2).Text = DisNum(Rt2)
                 txtQrtI(2).Visible = False
                 lblCRtAdd(6).Visible = False
                 lblCRtI(6).Visible = False
-                txtQrtR(3).Text = DisNum(X4)
+                txtQrtR(3).Text = DisNum(Rt3)
                 txtQrtI(3).Visible = False
                 lblCRtAdd(7).Visible = False
                 lblCRtI(7).Visible = False
@@ -73,43 +73,43 @@ Partial Friend Class frmRtMain
 		Else
 			'reduces cubic function to single root
 			If ImagRts Then
-				' When CubicSolve reports complex roots, only the real root X serves as the
+				' When CubicSolve reports complex roots, only the real root Rt1 serves as the
 				' resolvent root.
 				SolCount = 0
-                X21(0) = X
+                ResolventRts(0) = Rt1
 			Else
 				SolCount = -1
 				' A resolvent root y is kept only if a^2/4 + y - b and (y/2)^2 - d are both
 				' non-negative, so the square roots that split the quartic into two quadratics
 				' stay real.
-				If X >= (RT2 - (RT1 ^ 2) / 4) And X ^ 2 >= 4 * II Then
+				If Rt1 >= (CoefB - (CoefA ^ 2) / 4) And Rt1 ^ 2 >= 4 * CoefD Then
 					SolCount = SolCount + 1
-                    X21(SolCount) = X
+                    ResolventRts(SolCount) = Rt1
 				End If
-				If Z >= (RT2 - (RT1 ^ 2) / 4) And Z ^ 2 >= 4 * II Then
+				If Rt2 >= (CoefB - (CoefA ^ 2) / 4) And Rt2 ^ 2 >= 4 * CoefD Then
 					SolCount = SolCount + 1
-                    X21(SolCount) = Z
+                    ResolventRts(SolCount) = Rt2
 				End If
-				If X4 >= (RT2 - (RT1 ^ 2) / 4) And X4 ^ 2 >= 4 * II Then
+				If Rt3 >= (CoefB - (CoefA ^ 2) / 4) And Rt3 ^ 2 >= 4 * CoefD Then
 					SolCount = SolCount + 1
-                    X21(SolCount) = X4
+                    ResolventRts(SolCount) = Rt3
 				End If
 			End If
 			K = 0
 			For N = 0 To SolCount
                 StartK = K
-                X22(0) = (RT1 / 2) + System.Math.Sqrt((RT1 ^ 2) / 4 + X21(N) - RT2)
-                X22(1) = (RT1 / 2) - System.Math.Sqrt((RT1 ^ 2) / 4 + X21(N) - RT2)
-				X1(0) = (X21(N) / 2) + System.Math.Sqrt(System.Math.Abs((X21(N) / 2) ^ 2 - II))
-				X1(1) = (X21(N) / 2) - System.Math.Sqrt(System.Math.Abs((X21(N) / 2) ^ 2 - II))
-				' X22 holds the two candidate linear coefficients and X1 the two candidate
+                LinearCo(0) = (CoefA / 2) + System.Math.Sqrt((CoefA ^ 2) / 4 + ResolventRts(N) - CoefB)
+                LinearCo(1) = (CoefA / 2) - System.Math.Sqrt((CoefA ^ 2) / 4 + ResolventRts(N) - CoefB)
+				ConstCo(0) = (ResolventRts(N) / 2) + System.Math.Sqrt(System.Math.Abs((ResolventRts(N) / 2) ^ 2 - CoefD))
+				ConstCo(1) = (ResolventRts(N) / 2) - System.Math.Sqrt(System.Math.Abs((ResolventRts(N) / 2) ^ 2 - CoefD))
+				' LinearCo holds the two candidate linear coefficients and ConstCo the two candidate
 				' constant terms of the quadratic factors. Which sign pairs with which is not
 				' known here, so all four combinations are tried and each result is checked
 				' against the quartic itself.
 				For A = 0 To 1
 					For H = 0 To 1
-						QuadSolve(1, X22(A), X1(H), Rt, QuadR, QuadI)
-						If Not Rt Then
+						QuadSolve(1, LinearCo(A), ConstCo(H), CmpxRt, QuadR, QuadI)
+						If Not CmpxRt Then
 							Answer = QuadR + QuadI
 							QrtEq(CSng(Answer), 0, RealPart, Imaginary)
 							' A candidate is accepted only if the quartic there is smaller than
@@ -120,37 +120,37 @@ Partial Friend Class frmRtMain
 								K = K + 1
                                 ' Slots start at 1 because K is raised before writing; row 0 is
                                 ' never filled.
-                                Checked1(K, 0) = Answer
-                                Checked1(K, 1) = 0
+                                CheckedRts(K, 0) = Answer
+                                CheckedRts(K, 1) = 0
 							End If
 							Answer2 = QuadR - QuadI
 							QrtEq(CSng(Answer2), 0, RealPart, Imaginary)
 							If System.Math.Abs(RealPart) < System.Math.Abs(0.00001 * CSng(Answer2)) Then
 								K = K + 1
-                                Checked1(K, 0) = Answer2
-                                Checked1(K, 1) = 0
+                                CheckedRts(K, 0) = Answer2
+                                CheckedRts(K, 1) = 0
 							End If
 						Else
 							QrtEq(CSng(QuadR), CSng(QuadI), RealPart, Imaginary)
 							If System.Math.Abs(RealPart) <= System.Math.Abs(0.00001 * CSng(QuadR)) And System.Math.Abs(Imaginary) <= System.Math.Abs(0.00001 * CSng(QuadI)) Then
 								K = K + 1
-                                Checked1(K, 0) = QuadR
-                                Checked1(K, 1) = QuadI
+                                CheckedRts(K, 0) = QuadR
+                                CheckedRts(K, 1) = QuadI
 							End If
 							QrtEq(CSng(QuadR), -1 * CSng(QuadI), RealPart, Imaginary)
 							If System.Math.Abs(RealPart) <= System.Math.Abs(0.00001 * CSng(QuadR)) And System.Math.Abs(Imaginary) <= System.Math.Abs(0.00001 * CSng(QuadI)) Then
 								K = K + 1
-                                Checked1(K, 0) = QuadR
-                                Checked1(K, 1) = -1 * QuadI
+                                CheckedRts(K, 0) = QuadR
+                                CheckedRts(K, 1) = -1 * QuadI
 							End If
 						End If
                         ' Equal constant terms here, or equal linear coefficients below, would
                         ' give the same quadratic twice, so the second pass is skipped.
-                        If X1(1) = X1(0) Then
+                        If ConstCo(1) = ConstCo(0) Then
                             Exit For
                         End If
 					Next H
-                    If X22(1) = X22(0) Then
+                    If LinearCo(1) = LinearCo(0) Then
                         Exit For
                     End If
 				Next A
@@ -159,22 +159,22 @@ Partial Friend Class frmRtMain
 				If K > StartK Then
 					For J = StartK + 1 To K
 						For I = J + 1 To K
-                            If Checked1(J, 0) > Checked1(I, 0) Then
-                                TempX = Checked1(J, 0)
-                                TempY = Checked1(J, 1)
-                                Checked1(J, 0) = Checked1(I, 0)
-                                Checked1(J, 1) = Checked1(I, 1)
-                                Checked1(I, 0) = TempX
-                                Checked1(I, 1) = TempY
+                            If CheckedRts(J, 0) > CheckedRts(I, 0) Then
+                                TempX = CheckedRts(J, 0)
+                                TempY = CheckedRts(J, 1)
+                                CheckedRts(J, 0) = CheckedRts(I, 0)
+                                CheckedRts(J, 1) = CheckedRts(I, 1)
+                                CheckedRts(I, 0) = TempX
+                                CheckedRts(I, 1) = TempY
                             End If
 						Next I
                         ' Once four or more roots are already stored, each sorted entry of the new
                         ' batch that differs is copied four slots down, into the displayed range 1
                         ' to 4.
                         If StartK >= 4 Then
-                            If Not (Checked1(J, 0) = Checked1(J - 4, 0) And Checked1(J, 1) = Checked1(J - 4, 1)) Then
-                                Checked1(J - 4, 0) = Checked1(J, 0)
-                                Checked1(J - 4, 1) = Checked1(J, 1)
+                            If Not (CheckedRts(J, 0) = CheckedRts(J - 4, 0) And CheckedRts(J, 1) = CheckedRts(J - 4, 1)) Then
+                                CheckedRts(J - 4, 0) = CheckedRts(J, 0)
+                                CheckedRts(J - 4, 1) = CheckedRts(J, 1)
                             End If
                         End If
 					Next J
@@ -183,17 +183,17 @@ Partial Friend Class frmRtMain
 			' Slots 1 to 4 feed root boxes 0 to 3 and label pairs 4 to 7. A zero imaginary part
 			' hides the imaginary box and its labels.
 			For J = 1 To 4
-                If Checked1(J, 1) = 0 Then
+                If CheckedRts(J, 1) = 0 Then
                     lblCRtAdd(J + 3).Visible = False
                     lblCRtI(J + 3).Visible = False
                     txtQrtI(J - 1).Visible = False
-                    txtQrtR(J - 1).Text = DisNum(Checked1(J, 0))
+                    txtQrtR(J - 1).Text = DisNum(CheckedRts(J, 0))
                 Else
                     lblCRtAdd(J + 3).Visible = True
                     lblCRtI(J + 3).Visible = True
                     txtQrtI(J - 1).Visible = True
-                    txtQrtR(J - 1).Text = DisNum(Checked1(J, 0))
-                    txtQrtI(J - 1).Text = DisNum(Checked1(J, 1))
+                    txtQrtR(J - 1).Text = DisNum(CheckedRts(J, 0))
+                    txtQrtI(J - 1).Text = DisNum(CheckedRts(J, 1))
                 End If
 			Next J
 		End If
@@ -219,12 +219,12 @@ Partial Friend Class frmRtMain
 	''' adds only to the real part. Each call reads and converts the boxes again.
 	''' </summary>
 	Private Sub QrtEq(ByRef RVar As Double, ByRef IVar As Double, ByRef RealSol As Double, ByRef ImagSol As Double)
-		Dim SqI, SqR, Delta, Gamma, Alpha, Beta As Double
-        CpxExp(RVar, IVar, 4, Beta, Alpha)
-        CpxExp(RVar, IVar, 3, Gamma, Delta)
-        CpxExp(RVar, IVar, 2, SqR, SqI)
-		RealSol = Beta + CSng(txtQrtCo(0).Text) * Gamma + CSng(txtQrtCo(1).Text) * SqR + CSng(txtQrtCo(2).Text) * RVar + CSng(txtQrtCo(3).Text)
-		ImagSol = Alpha + CSng(txtQrtCo(0).Text) * Delta + CSng(txtQrtCo(1).Text) * SqI + CSng(txtQrtCo(2).Text) * IVar
+		Dim Re2, Im2, Re3, Im3, Re4, Im4 As Double
+        CpxExp(RVar, IVar, 4, Re4, Im4)
+        CpxExp(RVar, IVar, 3, Re3, Im3)
+        CpxExp(RVar, IVar, 2, Re2, Im2)
+		RealSol = Re4 + CSng(txtQrtCo(0).Text) * Re3 + CSng(txtQrtCo(1).Text) * Re2 + CSng(txtQrtCo(2).Text) * RVar + CSng(txtQrtCo(3).Text)
+		ImagSol = Im4 + CSng(txtQrtCo(0).Text) * Im3 + CSng(txtQrtCo(1).Text) * Im2 + CSng(txtQrtCo(2).Text) * IVar
 	End Sub
 	Private Sub txtQuadCo_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtQuadCo.Enter
 		Dim Index As Short = txtQuadCo.GetIndex(eventSender)
@@ -319,15 +319,15 @@ Partial Friend Class frmRtMain
 	Private Sub cmdCpx_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCpx.Click
 		Dim RSquare, RatioR, RatioI As Double
 		Dim I As Short
-		Dim X, Y As Double
+		Dim RealPart, Imaginary As Double
 
         For I = 1 To 2
             If txtCpxR(I).Text = "" Or txtCpxI(I).Text = "" Then Exit For
         Next I
         If I > 2 Then
-            CpxMult(CSng(txtCpxR(1).Text), CSng(txtCpxI(1).Text), CSng(txtCpxR(2).Text), CSng(txtCpxI(2).Text), Y, X)
-            txtCpxR(0).Text = DisNum(Y)
-            txtCpxI(0).Text = DisNum(X)
+            CpxMult(CSng(txtCpxR(1).Text), CSng(txtCpxI(1).Text), CSng(txtCpxR(2).Text), CSng(txtCpxI(2).Text), RealPart, Imaginary)
+            txtCpxR(0).Text = DisNum(RealPart)
+            txtCpxI(0).Text = DisNum(Imaginary)
         End If
         For I = 3 To 4
             If txtCpxR(I).Text = "" Or txtCpxI(I).Text = "" Then Exit For
@@ -366,13 +366,13 @@ Partial Friend Class frmRtMain
             End If
         End If
         If txtCpxR(6).Text = "" Or txtCpxI(6).Text = "" Then Exit Sub
-        CpxExp(CSng(txtCpxR(6).Text), CSng(txtCpxI(6).Text), CShort(txtCpxE.Text), Y, X)
-        txtCpxR(7).Text = DisNum(Y)
-        txtCpxI(7).Text = DisNum(X)
+        CpxExp(CSng(txtCpxR(6).Text), CSng(txtCpxI(6).Text), CShort(txtCpxE.Text), RealPart, Imaginary)
+        txtCpxR(7).Text = DisNum(RealPart)
+        txtCpxI(7).Text = DisNum(Imaginary)
     End Sub
 
     Private Sub cmdIntExt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdIntExt.Click
-		Dim SlopeIO As Double
+		Dim Slope As Double
         If txtInterpX(1).Text = "" Or txtInterpX(2).Text = "" Or txtInterpY(1).Text = "" Or txtInterpY(2).Text = "" Or txtInterpX(0).Text = "" Then
             MsgBox("Unrecognized Interpolation Point(s)", MsgBoxStyle.OkOnly, "Input ERROR")
             Exit Sub
@@ -380,8 +380,8 @@ Partial Friend Class frmRtMain
         ' With Option Strict Off the box texts convert to Double in arithmetic, and the final +
         ' also adds numerically. Points (0, 1) and (2, 5) give slope 2, so x = 3 yields 7. An x
         ' outside the two points extends the same line.
-        SlopeIO = (txtInterpY(2).Text - txtInterpY(1).Text) / (txtInterpX(2).Text - txtInterpX(1).Text)
-        txtInterpY(0).Text = SlopeIO * (txtInterpX(0).Text - txtInterpX(1).Text) + txtInterpY(1).Text
+        Slope = (txtInterpY(2).Text - txtInterpY(1).Text) / (txtInterpX(2).Text - txtInterpX(1).Text)
+        txtInterpY(0).Text = Slope * (txtInterpX(0).Text - txtInterpX(1).Text) + txtInterpY(1).Text
     End Sub
 
     ''' <summary>
@@ -423,13 +423,13 @@ Partial Friend Class frmRtMain
     End Sub
     '' Format Function Into Better Readable Variable Format
     Private Function DisNum(ByRef Value As Double) As String
-        Dim ReVal As Integer
-        ReVal = Integer.MaxValue
-        If System.Math.Abs(Value) < ReVal Then ReVal = CInt(System.Math.Abs(Value))
+        Dim Magnitude As Integer
+        Magnitude = Integer.MaxValue
+        If System.Math.Abs(Value) < Magnitude Then Magnitude = CInt(System.Math.Abs(Value))
         ' Select Case takes the first matching range, so decimals grow as magnitude shrinks:
         ' 1234.5 shows as 1234.50, 3.14159 as 3.1416 and 0.3 as 0.300000. Magnitudes above
         ' 1,000,000 fall to the scientific format.
-        Select Case ReVal
+        Select Case Magnitude
             Case 10000 To 1000000
                 DisNum = Format(Value, "#0")
             Case 11000 To 100000
